@@ -1,0 +1,13 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub TheWindowOpensWithItsFourTabsFillingIt()
+        Using window As New Form1()
+            window.Show()
+            Dim tabs = window.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(page) page.Text)
+            Assert.Equal({"Encrypt", "Decrypt", "Calculate Checksum", "Calculate Hashes"}, tabs)
+            Assert.Equal(window.ClientSize, window.TabControl1.Size)
+        End Using
+    End Sub
+
+End Class
