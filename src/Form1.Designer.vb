@@ -294,14 +294,14 @@ Partial Class Form1
         '
         'KryptonTextBox2
         '
-        Me.KryptonTextBox2.Location = New System.Drawing.Point(141, 106)
+        Me.KryptonTextBox2.Location = New System.Drawing.Point(141, 139)
         Me.KryptonTextBox2.Name = "KryptonTextBox2"
         Me.KryptonTextBox2.Size = New System.Drawing.Size(230, 20)
         Me.KryptonTextBox2.TabIndex = 4
         '
         'KryptonTextBox1
         '
-        Me.KryptonTextBox1.Location = New System.Drawing.Point(141, 139)
+        Me.KryptonTextBox1.Location = New System.Drawing.Point(141, 106)
         Me.KryptonTextBox1.Name = "KryptonTextBox1"
         Me.KryptonTextBox1.Size = New System.Drawing.Size(230, 20)
         Me.KryptonTextBox1.TabIndex = 3
