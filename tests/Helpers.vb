@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Answers each modal dialog that a job opens (InputBox, MsgBox, MessageBox, OpenFileDialog) while it
 ' lives: types the answer into the dialog's text or file name box, clicks OK or Open, and keeps the
 ' message that a message box showed.
@@ -34,3 +36,15 @@ Friend NotInheritable Class DialogAnswerer
     End Sub
 
 End Class
+
+Friend Module Windows
+
+    ' Form1 as Sub Main creates it, shown, with the given tab picked as a user would pick it.
+    Function ShownAt(tab As Integer) As Form1
+        Dim window As New Form1()
+        window.Show()
+        window.TabControl1.SelectedIndex = tab
+        Return window
+    End Function
+
+End Module
