@@ -2,11 +2,12 @@ Public Class CryptTests
 
     Private Const Encrypted = "mw36Qi90PsGaQ0OYoLWDIg=="
 
-    Private Shared Function Encrypt(text As String, kind As String, password As String) As String
+    Private Shared Function Encrypt(text As String, kind As String, password As String, Optional messages As List(Of String) = Nothing) As String
         Using window = ShownAt(0), dialogs As New DialogAnswerer(password)
             window.KryptonRichTextBox2.Text = text
             window.KryptonComboBox1.SelectedItem = kind
             window.KryptonButton1.PerformClick()
+            messages?.AddRange(dialogs.Messages)
             Return window.KryptonRichTextBox1.Text
         End Using
     End Function
@@ -33,11 +34,9 @@ Public Class CryptTests
 
     <Fact>
     Public Sub EncryptBinaryOfNoTextSaysItFailed()
-        Using window = ShownAt(0), dialogs As New DialogAnswerer()
-            window.KryptonComboBox1.SelectedItem = "Binary"
-            window.KryptonButton1.PerformClick()
-            Assert.Equal({"The Binary Data Failed To Be Processed"}, dialogs.Messages)
-        End Using
+        Dim messages As New List(Of String)
+        Encrypt("", "Binary", "", messages)
+        Assert.Equal({"The Binary Data Failed To Be Processed"}, messages)
     End Sub
 
     <Fact>
