@@ -20,7 +20,7 @@ Public Class Form1
                 DES.Key = Hash.ComputeHash(System.Text.ASCIIEncoding.ASCII.GetBytes(InputBox("Please Enter A Password For Your Text", "Password Required")))
                 DES.Mode = CipherMode.ECB
                 Dim DESEncrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateEncryptor
-                Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(KryptonRichTextBox2.Text)
+                Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(KryptonRichTextBox2.Text)
                 KryptonRichTextBox1.Text = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Catch ex As Exception
                 MessageBox.Show("The Following Error(s) Have Occurred During The Operation:  " + ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -51,7 +51,7 @@ Public Class Form1
                 DES.Mode = CipherMode.ECB
                 Dim DESDecrypter As System.Security.Cryptography.ICryptoTransform = DES.CreateDecryptor
                 Dim Buffer As Byte() = Convert.FromBase64String(KryptonRichTextBox4.Text)
-                KryptonRichTextBox3.Text = System.Text.ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+                KryptonRichTextBox3.Text = System.Text.Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Catch ex As Exception
                 MessageBox.Show("The Following error(s) Have Occurred: " + ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

@@ -25,6 +25,7 @@ Public Class CryptTests
     <Fact>
     Public Sub EncryptBase64IsTripleDESUnderThePasswordsMD5()
         Assert.Equal(Encrypted, Encrypt("Hello World", "Base64", "secret"))
+        Assert.Equal("Grüße", Decrypt(Encrypt("Grüße", "Base64", "secret"), "Base64", "secret"))
     End Sub
 
     <Fact>
