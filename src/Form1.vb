@@ -30,7 +30,7 @@ Public Class Form1
             Try
                 Dim blah As String = Nothing
                 Dim sb As New System.Text.StringBuilder
-                Dim stringbytes() As Byte = Encoding.ASCII.GetBytes(KryptonRichTextBox2.Text)
+                Dim stringbytes() As Byte = Encoding.UTF8.GetBytes(KryptonRichTextBox2.Text)
                 For Each b As Byte In stringbytes
                     sb.Append(Convert.ToString(b, 2).PadLeft(8, "0"c))
                     sb.Append(" ")
@@ -64,7 +64,7 @@ Public Class Form1
             For i As Integer = 0 To Bytes.Length - 1
                 Bytes(i) = Convert.ToByte(text.Substring(i * 8, 8), 2)
             Next
-            str = Encoding.ASCII.GetString(Bytes)
+            str = Encoding.UTF8.GetString(Bytes)
             KryptonRichTextBox3.Text = str
         End If
     End Sub
@@ -150,7 +150,7 @@ Public Class Form1
 
     Public Function StringToSHA512(content As String) As String
         Dim objSHA As New Security.Cryptography.SHA512Managed
-        Dim byteConvert() As Byte = System.Text.Encoding.ASCII.GetBytes(content)
+        Dim byteConvert() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         byteConvert = objSHA.ComputeHash(byteConvert)
         Dim newhashbyte As String = Nothing
         For Each item As Byte In byteConvert
