@@ -28,15 +28,13 @@ Public Class Form1
         End If
         If KryptonComboBox1.Text = "Binary" Then
             Try
-                Dim blah As String = Nothing
                 Dim sb As New System.Text.StringBuilder
                 Dim stringbytes() As Byte = Encoding.UTF8.GetBytes(KryptonRichTextBox2.Text)
                 For Each b As Byte In stringbytes
                     sb.Append(Convert.ToString(b, 2).PadLeft(8, "0"c))
                     sb.Append(" ")
                 Next
-                blah = sb.ToString().Substring(0, sb.ToString.Length - 1)
-                KryptonRichTextBox1.Text = blah
+                KryptonRichTextBox1.Text = sb.ToString().Substring(0, sb.ToString.Length - 1)
             Catch ex As Exception
                 MsgBox("The Binary Data Failed To Be Processed")
             End Try
@@ -58,14 +56,12 @@ Public Class Form1
         End If
         If KryptonComboBox2.Text = "Binary" Then
 
-            Dim str As String = Nothing
             Dim text As String = Regex.Replace(KryptonRichTextBox4.Text, "[^01]", "")
             Dim Bytes As Byte() = New Byte(text.Length \ 8 - 1) {}
             For i As Integer = 0 To Bytes.Length - 1
                 Bytes(i) = Convert.ToByte(text.Substring(i * 8, 8), 2)
             Next
-            str = Encoding.UTF8.GetString(Bytes)
-            KryptonRichTextBox3.Text = str
+            KryptonRichTextBox3.Text = Encoding.UTF8.GetString(Bytes)
         End If
     End Sub
 
@@ -97,9 +93,7 @@ Public Class Form1
             End Using
 
 
-            Dim baseConv As String = System.BitConverter.ToString(MyFileMD5Checksum)
-            Dim reu As String = baseConv.Replace("-", String.Empty)
-            KryptonTextBox2.Text = reu
+            KryptonTextBox2.Text = System.BitConverter.ToString(MyFileMD5Checksum).Replace("-", String.Empty)
         End If
     End Sub
 
@@ -132,15 +126,11 @@ Public Class Form1
             KryptonTextBox4.Text = StringToSHA512(KryptonTextBox5.Text)
         End If
         If KryptonComboBox3.Text = "MD5" Then
-            Dim prestring As String
-            Dim pre1string As String
-            prestring = KryptonTextBox5.Text
             Try
-                Dim encodeBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(prestring)
+                Dim encodeBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(KryptonTextBox5.Text)
                 Dim md5 As System.Security.Cryptography.MD5CryptoServiceProvider = New System.Security.Cryptography.MD5CryptoServiceProvider
                 Dim random_output() As Byte = md5.ComputeHash(encodeBytes)
-                pre1string = Replace(BitConverter.ToString(random_output), "-", "")
-                KryptonTextBox4.Text = pre1string
+                KryptonTextBox4.Text = Replace(BitConverter.ToString(random_output), "-", "")
 
             Catch ex As Exception
                 MsgBox("Failed To Hash Text To A MD5 String")
