@@ -56,10 +56,10 @@ Public Class Form1
         End If
         If KryptonComboBox2.Text = "Binary" Then
 
-            Dim text As String = Regex.Replace(KryptonRichTextBox4.Text, "[^01]", "")
-            Dim Bytes As Byte() = New Byte(text.Length \ 8 - 1) {}
+            Dim bits As String = Regex.Replace(KryptonRichTextBox4.Text, "[^01]", "")
+            Dim Bytes As Byte() = New Byte(bits.Length \ 8 - 1) {}
             For i As Integer = 0 To Bytes.Length - 1
-                Bytes(i) = Convert.ToByte(text.Substring(i * 8, 8), 2)
+                Bytes(i) = Convert.ToByte(bits.Substring(i * 8, 8), 2)
             Next
             KryptonRichTextBox3.Text = Encoding.UTF8.GetString(Bytes)
         End If
@@ -129,8 +129,8 @@ Public Class Form1
             Try
                 Dim encodeBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(KryptonTextBox5.Text)
                 Dim md5 As System.Security.Cryptography.MD5CryptoServiceProvider = New System.Security.Cryptography.MD5CryptoServiceProvider
-                Dim random_output() As Byte = md5.ComputeHash(encodeBytes)
-                KryptonTextBox4.Text = Replace(BitConverter.ToString(random_output), "-", "")
+                Dim hashBytes() As Byte = md5.ComputeHash(encodeBytes)
+                KryptonTextBox4.Text = Replace(BitConverter.ToString(hashBytes), "-", "")
 
             Catch ex As Exception
                 MsgBox("Failed To Hash Text To A MD5 String")
@@ -142,11 +142,11 @@ Public Class Form1
         Dim objSHA As New Security.Cryptography.SHA512Managed
         Dim byteConvert() As Byte = System.Text.Encoding.UTF8.GetBytes(content)
         byteConvert = objSHA.ComputeHash(byteConvert)
-        Dim newhashbyte As String = Nothing
+        Dim hashHex As String = Nothing
         For Each item As Byte In byteConvert
-            newhashbyte += item.ToString("x2")
+            hashHex += item.ToString("x2")
         Next
-        Return newhashbyte
+        Return hashHex
     End Function
 
 End Class
